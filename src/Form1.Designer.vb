@@ -233,8 +233,8 @@ Partial Class Form1
         '
         'ListingConnection
         '
-        Me.ListingConnection.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Password="""";User ID=Admin;Data Source=C:\Docu" & _
-        "ments and Settings\User\Desktop\DataGrid\bin\Database\Database.mdb;Mode=Share " & _
+        Me.ListingConnection.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Password="""";User ID=Admin;Data Source=Database\Da" & _
+        "tabase.mdb;Mode=Share " & _
         "Deny None;Extended Properties="""";Jet OLEDB:System database="""";Jet OLEDB:Registr" & _
         "y Path="""";Jet OLEDB:Database Password="""";Jet OLEDB:Engine Type=5;Jet OLEDB:Data" & _
         "base Locking Mode=1;Jet OLEDB:Global Partial Bulk Ops=2;Jet OLEDB:Global Bulk Tr" & _
