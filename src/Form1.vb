@@ -164,7 +164,7 @@ Public Class Form1
                 .NullText = Nothing
             End With
             tsDistributeTable.GridColumnStyles.Add(cs)
-            DataGrid.TableStyles.Add(tsDistributeTable)
+            If DataGrid.TableStyles.Count = 0 Then DataGrid.TableStyles.Add(tsDistributeTable)
 
             ListingConnection.Close()
         Catch exceptionErr As System.Data.OleDb.OleDbException
