@@ -103,7 +103,8 @@ Partial Class Form1
         "sting.Amount AS Expr1, Listing.ClientCode AS Expr2, Listing.ClientName AS Expr3," & _
         " Listing.InvoiceCode, Listing.ListingCode, Listing.MagazineCode AS Expr4, Listin" & _
         "g.MagazineName AS Expr5, Listing.Pec, Listing.Price, Listing.Taken FROM Client I" & _
-        "NNER JOIN Listing ON Client.ClientCode = Listing.ClientCode, Magazine"
+        "NNER JOIN Listing ON Client.ClientCode = Listing.ClientCode, Magazine WHERE Listi" & _
+        "ng.MagazineCode = Magazine.MagazineCode"
         Me.ListingSelectCommand.Connection = Me.ListingConnection
         '
         'OleDbInsertCommand1
