@@ -34,12 +34,12 @@ Public Class Form1
                 Me.cboSupplierName.Items.Clear()
             End If
 
-            ListingConnection.Close()
-
         Catch exceptionErr As System.Data.OleDb.OleDbException
             MessageBox.Show(exceptionErr.ToString(), Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
         Catch exceptionErr As InvalidOperationException
             MessageBox.Show(exceptionErr.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Finally
+            ListingConnection.Close()
         End Try
     End Sub
 
@@ -76,12 +76,12 @@ Public Class Form1
                 Me.cboMagazineName.Items.Clear()
             End If
 
-            ListingConnection.Close()
-
         Catch exceptionErr As System.Data.OleDb.OleDbException
             MessageBox.Show(exceptionErr.ToString(), Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
         Catch exceptionErr As InvalidOperationException
             MessageBox.Show(exceptionErr.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Finally
+            ListingConnection.Close()
         End Try
     End Sub
 
@@ -101,12 +101,13 @@ Public Class Form1
             ListingDataAdapter.SelectCommand.Parameters.AddWithValue("MagazineName", Convert.ToString(cboMagazineName.SelectedItem))
             ListingDataAdapter.Fill(ListingDataSet)
             subDisplayMagazineDetails(ListingDataSet)
-            ListingConnection.Close()
 
         Catch exceptionErr As System.Data.OleDb.OleDbException
             MessageBox.Show(exceptionErr.ToString(), Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
         Catch exceptionErr As InvalidOperationException
             MessageBox.Show(exceptionErr.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Finally
+            ListingConnection.Close()
         End Try
     End Sub
 
@@ -165,12 +166,12 @@ Public Class Form1
             End With
             tsDistributeTable.GridColumnStyles.Add(cs)
             If DataGrid.TableStyles.Count = 0 Then DataGrid.TableStyles.Add(tsDistributeTable)
-
-            ListingConnection.Close()
         Catch exceptionErr As System.Data.OleDb.OleDbException
             MessageBox.Show(exceptionErr.ToString(), Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
         Catch exceptionErr As InvalidOperationException
             MessageBox.Show(exceptionErr.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Finally
+            ListingConnection.Close()
         End Try
     End Sub
 
