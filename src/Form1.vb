@@ -23,12 +23,11 @@ Public Class Form1
             ListingDataAdapter.Fill(ListingDataSet)
 
             Dim dataTable As DataTable = ListingDataSet.Tables(0)
-            Dim rowCount As Integer
+            Dim rowIndex As Integer
             If dataTable.Rows.Count <> 0 Then
-                Dim count As Integer = dataTable.Rows.Count
                 Me.cboSupplierName.Items.Clear()
-                For rowCount = 0 To count - 1
-                    Me.cboSupplierName.Items.Add(Convert.ToString(dataTable.Rows(rowCount).Item(0)))
+                For rowIndex = 0 To dataTable.Rows.Count - 1
+                    Me.cboSupplierName.Items.Add(Convert.ToString(dataTable.Rows(rowIndex).Item(0)))
                 Next
             Else
                 Me.cboSupplierName.Items.Clear()
@@ -65,12 +64,11 @@ Public Class Form1
             ListingDataAdapter.Fill(ListingDataSet)
 
             Dim dataTable As DataTable = ListingDataSet.Tables(0)
-            Dim rowCount As Integer
+            Dim rowIndex As Integer
             If dataTable.Rows.Count <> 0 Then
-                Dim count As Integer = dataTable.Rows.Count
                 Me.cboMagazineName.Items.Clear()
-                For rowCount = 0 To count - 1
-                    Me.cboMagazineName.Items.Add(Convert.ToString(dataTable.Rows(rowCount).Item(0)))
+                For rowIndex = 0 To dataTable.Rows.Count - 1
+                    Me.cboMagazineName.Items.Add(Convert.ToString(dataTable.Rows(rowIndex).Item(0)))
                 Next
             Else
                 Me.cboMagazineName.Items.Clear()
