@@ -135,9 +135,8 @@ Public Class Form1
             ListingDataAdapter.Fill(DistributeDataSet)
             DataGrid.DataSource = DistributeDataSet.Tables(0)
 
-            Dim intCols, intCounter As Integer
-            intCols = DistributeDataSet.Tables(0).Columns.Count
-            For intCounter = 0 To intCols - 1
+            Dim intCounter As Integer
+            For intCounter = 0 To DistributeDataSet.Tables(0).Columns.Count - 1
 
                 ' Index 2 is Taken in the SELECT above. Reordering that column list makes a
                 ' different column the editable one.
